@@ -130,8 +130,8 @@ Module Module1
         tt = Now()
         Form6.Label2.Text = tt.ToString
 
-        Form6.ListView1.Items.Clear()
-        Form6.ListView2.Items.Clear()
+        Form6.ListView1.Clear()
+        Form6.ListView2.Clear()
 
         Form6.ListView2.View = View.Details
         'ヘッダの設定(第2引数は幅,第3引数は文字のそろえ)
@@ -220,8 +220,8 @@ Module Module1
         Try
 
 
-            ' yomu builds its path from banseiseki as it already stands; banseiseki is rebuilt
-            ' from sban only in Finally.
+            ' yomu builds its path from banseiseki, so it is made from sban first.
+            banseiseki = sban & "seisekif1" & ".csv"
             yomu()
 
 
