@@ -7,7 +7,7 @@ Public Class DrillTests
         Assert.True(Program.Forms.Form1.Visible)
         Assert.False(Program.Forms.Form2.Visible)
         Session("21", "山田", 10)
-        Dim lines = Record(1, "21")
+        Dim lines = Record("21")
         Assert.Equal("算数,割合計算１,21,山田", lines(0))
         Assert.Equal({"1,10,7,70", "2,10,10,100"}, lines.Skip(2).Select(AddressOf Counts))
     End Sub

@@ -44,8 +44,9 @@ Public MustInherit Class ProgramTest
         Next
     End Sub
 
-    Protected Function Record(kind As Integer, number As String) As String()
-        Return File.ReadAllLines("c:/BRIBENIA_7/wariai" & kind & "/" & number & "seisekif1.csv")
+    ' The lines of a pupil's wariai1 record file.
+    Protected Function Record(number As String) As String()
+        Return File.ReadAllLines("c:/BRIBENIA_7/wariai1/" & number & "seisekif1.csv")
     End Function
 
     ' The first four fields of a record line, trimmed: 回数, 問題数, 正解数, 点数.

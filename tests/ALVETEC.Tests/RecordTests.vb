@@ -30,8 +30,8 @@ Public Class RecordTests
         banseiseki = Nothing
         Session("12", "田中", 8)
         Session("13", "鈴木", 9)
-        Assert.Equal({"1,10,5,50", "2,10,6,60", "3,10,8,80"}, Record(1, "12").Skip(2).Select(AddressOf Counts))
-        Dim other = Record(1, "13")
+        Assert.Equal({"1,10,5,50", "2,10,6,60", "3,10,8,80"}, Record("12").Skip(2).Select(AddressOf Counts))
+        Dim other = Record("13")
         Assert.Equal("算数,割合計算１,13,鈴木", other(0))
         Assert.Equal({"1,10,9,90"}, other.Skip(2).Select(AddressOf Counts))
     End Sub
