@@ -57,7 +57,7 @@ Module Module1
 
     ''' <summary>
     ''' Shows one pupil's record for the subject last chosen in seiseki. If the file is missing, the
-    ''' StreamReader throws and nothing here catches it.
+    ''' choice of record is shown again.
     ''' </summary>
     Public Sub seiseki_wariai1()
 
@@ -69,6 +69,19 @@ Module Module1
         ' c:\BRIBENIA_7\wariai1\12seisekif1.csv.
         mmfile = dvmei & foruda1 & foruda2 & banseiseki
 
+        ' The arrays get an entry for each line of the file, and reach at least index 2, where seiseki
+        ' puts the first session of a new file. A cancelled prompt or a number with no record file
+        ' leads back to the choice.
+        Dim gyou As Integer
+        Try
+            gyou = System.IO.File.ReadAllLines(mmfile).Length + 2
+        Catch ex As Exception
+            MsgBox("成績ファイルが存在しません。")
+            Form6.Hide()
+            Form5.Show()
+            Exit Sub
+        End Try
+        ReDim km(gyou, 50), kais(gyou), mons(gyou), seis(gyou), tens(gyou), dtsm(gyou), dt1m(gyou), sadtm(gyou)
 
         Dim objFile As New System.IO.StreamReader(mmfile)
 
@@ -84,7 +97,7 @@ Module Module1
 
 
         ' Reading stops at the end of the file or at the first blank line, and any later lines are
-        ' ignored. km holds at most 51 lines of 51 fields.
+        ' ignored. km holds at most 51 fields a line.
         Do While Line <> ""
             read_date = Split(Line, ",")
             zt = ""
@@ -255,7 +268,7 @@ Module Module1
             objEncoding = System.Text.Encoding.GetEncoding("UTF-8")
 
             ' False means overwrite: the whole file is rebuilt from the arrays, with the old rows
-            ' kept as they were read.
+            ' trimmed of the space that reading adds.
             Dim objFileWrite As New System.IO.StreamWriter(mmfile, False, objEncoding)
 
             mons(np) = mon
@@ -303,19 +316,19 @@ Module Module1
 
             Dim x2 As Integer
             For x2 = 2 To n
-                objFileWrite.Write(kais(x2))
+                objFileWrite.Write(Trim(kais(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(mons(x2))
+                objFileWrite.Write(Trim(mons(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(seis(x2))
+                objFileWrite.Write(Trim(seis(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(tens(x2))
+                objFileWrite.Write(Trim(tens(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(dtsm(x2))
+                objFileWrite.Write(Trim(dtsm(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(dt1m(x2))
+                objFileWrite.Write(Trim(dt1m(x2)))
                 objFileWrite.Write(",")
-                objFileWrite.Write(sadtm(x2))
+                objFileWrite.Write(Trim(sadtm(x2)))
 
                 objFileWrite.Write(vbCrLf)
             Next
@@ -336,8 +349,7 @@ Module Module1
             objFileWrite.Write(dt1s)
             objFileWrite.Write(",")
 
-            ' sadt only goes up to index 50. Elapsed time is end minus start in minutes, so 12 min
-            ' 30 s gives 12.5.
+            ' Elapsed time is end minus start in minutes, so 12 min 30 s gives 12.5.
             sadt(np) = dt1s - dtss
             objFileWrite.Write(sadt(np).TotalMinutes)
 
@@ -362,6 +374,9 @@ z11:
 
         mmfile = dvmei & foruda1 & foruda2 & banseiseki
 
+        ' The arrays get an entry for each line of the file and for the new session after them.
+        Dim gyou As Integer = System.IO.File.ReadAllLines(mmfile).Length + 2
+        ReDim km(gyou, 50), kais(gyou), mons(gyou), seis(gyou), tens(gyou), dtsm(gyou), dt1m(gyou), sadtm(gyou), sadt(gyou)
 
         Dim objFile As New System.IO.StreamReader(mmfile)
 

@@ -10,6 +10,9 @@ Public Class DrillTests
         Dim lines = Record("21")
         Assert.Equal("算数,割合計算１,21,山田", lines(0))
         Assert.Equal({"1,10,7,70", "2,10,10,100"}, lines.Skip(2).Select(AddressOf Counts))
+        File.WriteAllLines("c:/BRIBENIA_7/wariai1/22seisekif1.csv", {"算数,割合計算１,22,森", "回数"}.Concat(Enumerable.Range(1, 49).Select(Function(i) i & ",10,5,50,t1,t2,3")))
+        Session("22", "森", 3)
+        Assert.Equal(Enumerable.Range(1, 49).Select(Function(i) i & ",10,5,50").Append("50,10,3,30"), Record("22").Skip(2).Select(AddressOf Counts))
     End Sub
 
     <Fact>

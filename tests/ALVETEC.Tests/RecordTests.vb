@@ -22,6 +22,16 @@ Public Class RecordTests
             Assert.Equal(4, table.ListView2.Columns.Count)
             Assert.Equal(7, table.ListView1.Columns.Count)
         Next
+        File.WriteAllLines("c:/BRIBENIA_7/wariai3/32seisekif1.csv", {"算数,割合計算3,32,森", Header}.Concat(Enumerable.Range(1, 50).Select(Function(i) i & ",10,6,60,t1,t2,3")))
+        Reply = "32"
+        Program.Forms.Form5.Show()
+        Program.Forms.Form5.Button3.PerformClick()
+        Assert.Equal(50, table.ListView1.Items.Count)
+        Reply = "33"
+        Program.Forms.Form5.Show()
+        Program.Forms.Form5.Button3.PerformClick()
+        Assert.True(Program.Forms.Form5.Visible)
+        Assert.False(table.Visible)
     End Sub
 
     <Fact>
