@@ -87,9 +87,7 @@ Module Module1
 
         'ファイルから1行を読み込む
         Dim Line As String = objFile.ReadLine()
-        Dim read_date() As String
-        Dim test(100) As String
-        Dim zt As String
+        Dim read_data() As String
 
         n = 0
         Dim x1 As Integer
@@ -99,22 +97,16 @@ Module Module1
         ' Reading stops at the end of the file or at the first blank line, and any later lines are
         ' ignored. km holds at most 51 fields a line.
         Do While Line <> ""
-            read_date = Split(Line, ",")
-            zt = ""
+            read_data = Split(Line, ",")
 
-            For x1 = 0 To UBound(read_date)
+            For x1 = 0 To UBound(read_data)
                 ' Each field is kept with a leading space, which is why the table rows are
                 ' trimmed.
-                zt = zt & " " & read_date(x1)
-                test(x1) = zt
-                zt = ""
-                km(x8, x1) = test(x1)
+                km(x8, x1) = " " & read_data(x1)
 
             Next
 
             x8 = x8 + 1
-
-            zt = " "
 
             'ファイルから1行読み込む
             Line = objFile.ReadLine()
@@ -382,29 +374,21 @@ z11:
 
         'ファイルから1行を読み込む
         Dim Line As String = objFile.ReadLine()
-        Dim read_date() As String
-        Dim test(100) As String
-        Dim zt As String
+        Dim read_data() As String
 
         n = 0
         Dim x1 As Integer
         Dim x8 As Integer = 0
 
         Do While Line <> ""
-            read_date = Split(Line, ",")
-            zt = ""
+            read_data = Split(Line, ",")
 
-            For x1 = 0 To UBound(read_date)
-                zt = zt & " " & read_date(x1)
-                test(x1) = zt
-                zt = ""
-                km(x8, x1) = test(x1)
+            For x1 = 0 To UBound(read_data)
+                km(x8, x1) = " " & read_data(x1)
 
             Next
 
             x8 = x8 + 1
-
-            zt = " "
 
             'ファイルから1行読み込む
             Line = objFile.ReadLine()
