@@ -1,6 +1,6 @@
 ''' <summary>
-''' Shared state for the forms. foruda2 and koumokufile are set only in seiseki, and seiseki_wariai1
-''' uses them as they stand.
+''' Shared state for the forms. foruda2 and koumokufile are set by Form5's buttons and in seiseki,
+''' and seiseki_wariai1 uses them as they stand.
 ''' </summary>
 Module Module1
 
@@ -56,8 +56,8 @@ Module Module1
 
 
     ''' <summary>
-    ''' Shows one pupil's record for the subject last chosen in seiseki. If the file is missing, the
-    ''' choice of record is shown again.
+    ''' Shows one pupil's record for the kind chosen on Form5. If the file is missing, the choice of
+    ''' record is shown again.
     ''' </summary>
     Public Sub seiseki_wariai1()
 
