@@ -61,7 +61,7 @@ Module Module1
     ''' </summary>
     Public Sub seiseki_wariai1()
 
-        sban = (InputBox("番号を入力してください", "番号入力"))
+        sban = InputBox("番号を入力してください", "番号入力")
         banseiseki = sban & "seisekif1" & ".csv"
 
 
@@ -131,9 +131,7 @@ Module Module1
         Next x8
 
         Form6.Label1.Text = koumokufile & "成績記録表"
-        Dim tt As Date
-        tt = Now()
-        Form6.Label2.Text = tt.ToString
+        Form6.Label2.Text = Now().ToString
 
         Form6.ListView1.Clear()
         Form6.ListView2.Clear()
@@ -169,7 +167,7 @@ Module Module1
 
         For x8 = 2 To n
 
-            Dim lvi1 As New ListViewItem(km(x8, 0))
+            Dim lvi1 As New ListViewItem
             lvi1.Text = km(x8, 0).Trim
 
             lvi1.SubItems.Add(km(x8, 1).Trim)
@@ -195,28 +193,28 @@ Module Module1
 
         If koumoku = "wariai1" Then
             simei = Form2.TextBox3.Text
-            foruda2 = "wariai1" & "\"
+            foruda2 = "wariai1\"
             koumokufile = "割合計算１"
 
         ElseIf koumoku = "wariai2" Then
             simei = Form3.TextBox3.Text
-            foruda2 = "wariai2" & "\"
+            foruda2 = "wariai2\"
             koumokufile = "割合計算2"
         ElseIf koumoku = "wariai3" Then
             simei = Form4.TextBox3.Text
-            foruda2 = "wariai3" & "\"
+            foruda2 = "wariai3\"
             koumokufile = "割合計算3"
         ElseIf koumoku = "wariai4" Then
             simei = Form8.TextBox3.Text
-            foruda2 = "wariai4" & "\"
+            foruda2 = "wariai4\"
             koumokufile = "割合計算4"
         ElseIf koumoku = "wariai5" Then
             simei = Form9.TextBox3.Text
-            foruda2 = "wariai5" & "\"
+            foruda2 = "wariai5\"
             koumokufile = "割合計算5"
         ElseIf koumoku = "wariai6" Then
             simei = Form10.TextBox3.Text
-            foruda2 = "wariai6" & "\"
+            foruda2 = "wariai6\"
             koumokufile = "割合計算6"
 
 
